@@ -1,0 +1,38 @@
+Partial Class keypad
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ClearKey As System.Windows.Forms.Label
+    Friend WithEvents RightKey As System.Windows.Forms.Label
+    Friend WithEvents LeftKey As System.Windows.Forms.Label
+    Friend WithEvents DelKey As System.Windows.Forms.Label
+    Friend WithEvents enterKey As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Spacekey As System.Windows.Forms.Label
+    Friend WithEvents backkey As System.Windows.Forms.Label
+    Friend WithEvents key11 As System.Windows.Forms.Label
+    Friend WithEvents key12 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents key13 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents key16 As System.Windows.Forms.Label
+    Friend WithEvents key15 As System.Windows.Forms.Label
+    Friend WithEvents key14 As System.Windows.Forms.Label
+    Friend WithEvents key10 As System.Windows.Forms.Label
+    Friend WithEvents key9 As System.Windows.Forms.Label
+    Friend WithEvents key2 As System.Windows.Forms.Label
+    Friend WithEvents key22 As System.Windows.Forms.Label
+    Friend WithEvents key3 As System.Windows.Forms.Label
+    Friend WithEvents key24 As System.Windows.Forms.Label
+    Friend WithEvents key26 As System.Windows.Forms.Label
+    Friend WithEvents Nkey0 As System.Windows.Forms.Label
+    Friend WithEvents Nkey9 As System.Windows.Forms.Label
+    Friend WithEvents Nkey8 As System.Windows.Forms.Label
+    Friend WithEvents Nkey7 As System.Windows.Forms.Label
+    Friend WithEvents key21 As System.Windows.Forms.Label
+    Friend WithEvents key8 As System.Windows.Forms.Label
+    Friend WithEvents Nkey6 As System.Windows.Forms.Label
+    Friend WithEvents key25 As System.Windows.Forms.Label
+    Friend WithEvents Nkey5 As System.Windows.Forms.Label
+    Friend WithEvents key7 As System.Windows.Forms.Label
+End Class

@@ -44,12 +44,12 @@ Public Class BwSetupForm
             ' Parent of the current folder, e.g. CurDir "C:\Apps\Mobinv" gives "C:\Apps" and
             ' company 1 at "C:\Apps\Company1\". LastIndexOf is zero-based, so Mid takes exactly
             ' the characters before the last backslash.
-            sDrive = Mid(CurDir, 1, CurDir.LastIndexOf("\"))
-            Utilfile0.Bpath10 = sDrive & "\Company1\"
-            Utilfile0.Bpath20 = sDrive & "\Company2\"
-            Utilfile0.Bpath30 = sDrive & "\Company3\"
-            Utilfile0.Bpath40 = sDrive & "\Company4\"
-            Utilfile0.Bpath50 = sDrive & "\Company5\"
+            sDrive = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
+            Utilfile0.Bpath10 = sDrive & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath20 = sDrive & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath30 = sDrive & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath40 = sDrive & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath50 = sDrive & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
             SaveNoPath("Util.fil", 0, 1, 2, utln)
         End If
         If Utilfile0.windowsXP0 = "1" Then
@@ -108,12 +108,12 @@ Public Class BwSetupForm
         Utilfile0.Bname40 = Space(25)
         Utilfile0.Bname50 = Space(25)
         Dim sDrive As String
-        sDrive = Mid(CurDir, 1, CurDir.LastIndexOf("\"))
-        Utilfile0.Bpath10 = sDrive & "\Company1\"
-        Utilfile0.Bpath20 = sDrive & "\Company2\"
-        Utilfile0.Bpath30 = sDrive & "\Company3\"
-        Utilfile0.Bpath40 = sDrive & "\Company4\"
-        Utilfile0.Bpath50 = sDrive & "\Company5\"
+        sDrive = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
+        Utilfile0.Bpath10 = sDrive & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath20 = sDrive & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath30 = sDrive & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath40 = sDrive & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath50 = sDrive & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
 
         SaveNoPath("Util.fil", 0, 1, 2, utln)
         Dim T = New IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3) & "sysm9.dll"))
@@ -123,7 +123,7 @@ Public Class BwSetupForm
         Dim i, j, countIt As Integer
         On Error Resume Next
         Dim fromfolder, k As String
-        Dim T = New IO.FileInfo(Mid(Utilfile0.serialNum0, 1, 3) & "sysm9.dll")
+        Dim T = New IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3)) & "sysm9.dll")
         If Not T.Exists Then PUP(Mid(Utilfile0.serialNum0, 1, 3), "31", 1)
         ' This is a string comparison, so any value from "2" upward caps a trial copy at one
         ' emergency unlock.
@@ -393,7 +393,7 @@ ErrorCopy:
     End Sub
 
     Private Sub BrowseBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseBut.Click
-        Dim iniDir As String = CurDir() & "\"
+        Dim iniDir As String = CurDir() & Path.DirectorySeparatorChar
         OpenFileDialog1.InitialDirectory = "C:\"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "DAT Files (*.dat)|*.dat|All files (*.*)|*.*"
@@ -403,7 +403,7 @@ ErrorCopy:
 
             ' Keeps the chosen file's folder with its trailing backslash, e.g.
             ' "D:\Share\Co2\BIZZWIZZ.DAT" gives "D:\Share\Co2\".
-            tempName = tempName.Substring(0, tempName.LastIndexOf("\") + 1)
+            tempName = tempName.Substring(0, tempName.LastIndexOf(Path.DirectorySeparatorChar) + 1)
             PathLabel.Text = Trim(tempName)
 
             ' ChDir restores the start folder, which the dialog may have changed. Util.fil, the
@@ -420,12 +420,12 @@ ErrorCopy:
             ' 256+32+4 is Yes/No with a question icon and No as default. Yes resets to the default
             ' path for the selected company.
             If MsgBox("Path change was canceled do you wish to change to the Default Path" & Chr(13) & Chr(13) & "Press YES for the Default Path" & Chr(13) & "Press NO for no change to the Currently saved path.", 256 + 32 + 4, "Which Path") = 6 Then
-                tempName = Mid(CurDir, 1, CurDir.LastIndexOf("\"))
-                If Val(CompanyNoBox.Text) = 1 Then Utilfile0.Bpath10 = tempName & "\Company1\" : PathLabel.Text = tempName & "\Company1\"
-                If Val(CompanyNoBox.Text) = 2 Then Utilfile0.Bpath20 = tempName & "\Company2\" : PathLabel.Text = tempName & "\Company2\"
-                If Val(CompanyNoBox.Text) = 3 Then Utilfile0.Bpath30 = tempName & "\Company3\" : PathLabel.Text = tempName & "\Company3\"
-                If Val(CompanyNoBox.Text) = 4 Then Utilfile0.Bpath40 = tempName & "\Company4\" : PathLabel.Text = tempName & "\Company4\"
-                If Val(CompanyNoBox.Text) = 5 Then Utilfile0.Bpath50 = tempName & "\Company5\" : PathLabel.Text = tempName & "\Company5\"
+                tempName = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
+                If Val(CompanyNoBox.Text) = 1 Then Utilfile0.Bpath10 = tempName & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
+                If Val(CompanyNoBox.Text) = 2 Then Utilfile0.Bpath20 = tempName & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
+                If Val(CompanyNoBox.Text) = 3 Then Utilfile0.Bpath30 = tempName & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
+                If Val(CompanyNoBox.Text) = 4 Then Utilfile0.Bpath40 = tempName & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
+                If Val(CompanyNoBox.Text) = 5 Then Utilfile0.Bpath50 = tempName & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
             End If
         End If
         SaveNoPath("Util.fil", 0, 1, 2, utln)

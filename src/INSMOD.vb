@@ -46,6 +46,8 @@ Public Module INSMOD
         Dim myDriveInfo As New System.IO.DriveInfo(envy)
         Dim computer As String = Mid(myDriveInfo.VolumeLabel & "         ", 1, 10)
         Dim G, endi, PUPPY9, ret9 As Integer
+        ' The lock file's name is always lower case, as case 1 writes it.
+        Param1 = LCase(Param1)
         Select Case Param3
             Case 1
                 ' Lock the program up
@@ -212,7 +214,7 @@ record_lock_trapend:
     Public Sub loadprogram(ByVal program As String, ByVal noDir As Integer)
         Dim runner9 As Process
         Dim path9 As String
-        If noDir = 0 Then path9 = CurDir() + "\" + program Else path9 = program
+        If noDir = 0 Then path9 = IO.Path.Combine(CurDir(), program) Else path9 = program
         On Error GoTo loadless9
         runner9 = New Process
         runner9.StartInfo.FileName = path9
@@ -226,7 +228,7 @@ loadless9:
     End Sub
     Public Sub loadhelp(ByVal helpfile As String)
         Dim runner9 As Process
-        Dim path9 As String = CurDir() + "\help\" + helpfile
+        Dim path9 As String = IO.Path.Combine(CurDir(), "help", helpfile)
         On Error GoTo loadless9
         runner9 = New Process
         runner9.StartInfo.FileName = path9

@@ -1,0 +1,77 @@
+' Stand-in for My.Computer.Keyboard.SendKeys, compiled in only where the build is not on
+' Windows: Mono's SendKeys throws on "{a}" and types wrong keys for others. This one reads the
+' SendKeys syntax that loadfiles uses (+ ^ % before a key, {NAME}, {c}, ~ for Enter, plain
+' characters) and sends real keystrokes with xdotool to the form that holds the focus.
+Namespace My
+    Partial Friend Class MyComputer
+        Public Shadows ReadOnly Property Keyboard As XdoKeyboard
+            Get
+                Return New XdoKeyboard
+            End Get
+        End Property
+    End Class
+
+    Friend Class XdoKeyboard
+        Private Shared ReadOnly KeyNames As New Dictionary(Of String, String) From {
+            {"BS", "BackSpace"}, {"BACKSPACE", "BackSpace"}, {"DEL", "Delete"}, {"DELETE", "Delete"},
+            {"INSERT", "Insert"}, {"INS", "Insert"}, {"LEFT", "Left"}, {"RIGHT", "Right"}, {"UP", "Up"},
+            {"DOWN", "Down"}, {"HOME", "Home"}, {"END", "End"}, {"TAB", "Tab"}, {"ESC", "Escape"},
+            {"ENTER", "Return"}, {"PGUP", "Prior"}, {"PGDN", "Next"}}
+
+        Public Sub SendKeys(keys As String, wait As Boolean)
+            Dim target As Form = Form.ActiveForm
+            For Each f As Form In Application.OpenForms
+                If f.ContainsFocus Then target = f
+            Next
+            If target IsNot Nothing Then Xdo("windowfocus --sync " & target.Handle.ToString())
+            Dim mods As New List(Of String)
+            Dim i As Integer = 0
+            While i < keys.Length
+                Dim c As Char = keys(i)
+                Dim close As Integer = If(c = "{"c, keys.IndexOf("}"c, i + 2), -1)
+                If c = "+"c Then
+                    mods.Add("shift")
+                ElseIf c = "^"c Then
+                    mods.Add("ctrl")
+                ElseIf c = "%"c Then
+                    mods.Add("alt")
+                ElseIf c = "~"c Then
+                    Press(mods, "key Return")
+                ElseIf close > 0 Then
+                    Dim name As String = keys.Substring(i + 1, close - i - 1)
+                    If name.Length = 1 Then
+                        Press(mods, "type -- " & Quote(name))
+                    ElseIf KeyNames.ContainsKey(name.ToUpper()) Then
+                        Press(mods, "key " & KeyNames(name.ToUpper()))
+                    Else
+                        Press(mods, "key " & name)
+                    End If
+                    i = close
+                Else
+                    Press(mods, "type -- " & Quote(c))
+                End If
+                i += 1
+            End While
+            ' A modifier with no key after it is pressed on its own, as "%" does for the menu.
+            If mods.Count > 0 Then Xdo("key " & String.Join(" ", mods))
+            If wait Then Application.DoEvents()
+        End Sub
+
+        Private Shared Sub Press(mods As List(Of String), command As String)
+            If mods.Count > 0 Then Xdo("keydown " & String.Join(" ", mods))
+            Xdo(command)
+            If mods.Count > 0 Then Xdo("keyup " & String.Join(" ", mods))
+            mods.Clear()
+        End Sub
+
+        Private Shared Function Quote(text As String) As String
+            Return """" & text.Replace("\", "\\").Replace("""", "\""") & """"
+        End Function
+
+        Private Shared Sub Xdo(args As String)
+            Using p As Process = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False})
+                p.WaitForExit()
+            End Using
+        End Sub
+    End Class
+End Namespace

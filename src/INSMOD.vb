@@ -232,6 +232,8 @@ loadless9:
         On Error GoTo loadless9
         runner9 = New Process
         runner9.StartInfo.FileName = path9
+        ' Mono does not open a document itself: the system's opener is asked for it.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then runner9.StartInfo.FileName = "xdg-open" : runner9.StartInfo.Arguments = """" & path9 & """"
         runner9.StartInfo.WindowStyle = ProcessWindowStyle.Maximized
         runner9.Start()
         runner9.Dispose()

@@ -54,8 +54,27 @@ Namespace My
             End While
             ' A modifier with no key after it is pressed on its own, as "%" does for the menu.
             If mods.Count > 0 Then Xdo("key " & String.Join(" ", mods))
-            If wait Then Application.DoEvents()
+            If wait Then
+                ' Mono's DoEvents skips the dialog-key step of the message loop (Tab, Escape),
+                ' so a filter does it for the keys that arrive meanwhile.
+                System.Windows.Forms.Application.AddMessageFilter(DialogKeys)
+                Application.DoEvents()
+                System.Windows.Forms.Application.RemoveMessageFilter(DialogKeys)
+            End If
         End Sub
+
+        Private Shared ReadOnly DialogKeys As New DialogKeyFilter
+
+        Private Class DialogKeyFilter
+            Implements IMessageFilter
+
+            Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+                ' WM_KEYDOWN, WM_CHAR, WM_SYSKEYDOWN, WM_SYSCHAR
+                If m.Msg <> &H100 AndAlso m.Msg <> &H102 AndAlso m.Msg <> &H104 AndAlso m.Msg <> &H106 Then Return False
+                Dim c As Control = Control.FromChildHandle(m.HWnd)
+                Return c IsNot Nothing AndAlso c.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed
+            End Function
+        End Class
 
         Private Shared Sub Press(mods As List(Of String), command As String)
             If mods.Count > 0 Then Xdo("keydown " & String.Join(" ", mods))

@@ -22,6 +22,13 @@ Module Wizard
         Return dir
     End Function
 
+    ''' <summary>Puts the built help folder into the install folder, as an install has it.</summary>
+    Sub CopyHelp(dir As String)
+        Dim help As String = Path.Combine(dir, "help")
+        Directory.CreateDirectory(help)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "help", "setup.htm"), Path.Combine(help, "setup.htm"))
+    End Sub
+
     ''' <summary>Replies to the next modal boxes in order: a button's caption, or "text=>OK" to type into the box first.</summary>
     Sub Answer(ParamArray buttons() As String)
         For Each b As String In buttons
@@ -46,6 +53,10 @@ Module Wizard
                 idle = Sub()
                            RemoveHandler Application.Idle, idle
                            Try
+                               ' A click on the bare screen first: the first click after an
+                               ' earlier run's key press is otherwise lost under Xvfb.
+                               Xdo("mousemove 0 0 click 1")
+                               Pump()
                                body(loadfiles.My.MyProject.Forms.BwSetupForm)
                            Catch ex As Exception
                                failure = ex
@@ -59,8 +70,9 @@ Module Wizard
                 loadfiles.My.MyProject.Application.Run(New String() {})
             End Sub)
         t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
-        t.Join()
+        If Not t.Join(120000) Then Throw New TimeoutException("The wizard did not finish; boxes seen: " & String.Join(" | ", Seen))
         Replies.Clear()
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
@@ -103,7 +115,7 @@ Module Wizard
     ''' <summary>A real mouse click in the middle of the control, as the user gives it.</summary>
     Sub Click(c As Control)
         Dim p As Drawing.Point = c.PointToScreen(New Drawing.Point(c.Width \ 2, c.Height \ 2))
-        Xdo("mousemove --sync " & p.X & " " & p.Y & " click 1")
+        Xdo("mousemove " & p.X & " " & p.Y & " click 1")
         Pump()
     End Sub
 
@@ -141,4 +153,32 @@ Module Wizard
         Xdo("windowfocus --sync " & id & " " & keys)
         Thread.Sleep(300)
     End Sub
+End Module
+
+''' <summary>
+''' A recording opener: an xdg-open first on PATH that writes what it was asked to open, so a
+''' test sees what the program's help start hands to the system.
+''' </summary>
+Module Opener
+    Private ReadOnly Log As String = Path.Combine(Path.GetTempPath(), "lf-opener-" & Process.GetCurrentProcess().Id)
+
+    Sub New()
+        Directory.CreateDirectory(Log)
+        File.WriteAllText(Path.Combine(Log, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$@"" >> """ & Log & "/opened""" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(Log, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Log & ":" & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
+    ''' <summary>Waits a little for the opener and returns what it was given since the last call.</summary>
+    Function Opened() As String
+        Dim f As String = Path.Combine(Log, "opened")
+        For i As Integer = 1 To 50
+            If File.Exists(f) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        If Not File.Exists(f) Then Return ""
+        Dim text As String = File.ReadAllText(f).Trim()
+        File.Delete(f)
+        Return text
+    End Function
 End Module

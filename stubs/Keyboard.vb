@@ -13,10 +13,9 @@ Namespace My
 
     Friend Class XdoKeyboard
         Private Shared ReadOnly KeyNames As New Dictionary(Of String, String) From {
-            {"BS", "BackSpace"}, {"BACKSPACE", "BackSpace"}, {"DEL", "Delete"}, {"DELETE", "Delete"},
-            {"INSERT", "Insert"}, {"INS", "Insert"}, {"LEFT", "Left"}, {"RIGHT", "Right"}, {"UP", "Up"},
-            {"DOWN", "Down"}, {"HOME", "Home"}, {"END", "End"}, {"TAB", "Tab"}, {"ESC", "Escape"},
-            {"ENTER", "Return"}, {"PGUP", "Prior"}, {"PGDN", "Next"}}
+            {"BS", "BackSpace"}, {"DEL", "Delete"}, {"INSERT", "Insert"}, {"LEFT", "Left"},
+            {"RIGHT", "Right"}, {"UP", "Up"}, {"DOWN", "Down"}, {"HOME", "Home"}, {"END", "End"},
+            {"TAB", "Tab"}, {"ESC", "Escape"}, {"PGUP", "Prior"}, {"PGDN", "Next"}}
 
         Public Sub SendKeys(keys As String, wait As Boolean)
             Dim target As Form = Form.ActiveForm

@@ -39,7 +39,7 @@ Namespace My
                 ElseIf close > 0 Then
                     Dim name As String = keys.Substring(i + 1, close - i - 1)
                     If name.Length = 1 Then
-                        Press(mods, "type -- " & Quote(name))
+                        TypeChar(target, mods, name)
                     ElseIf KeyNames.ContainsKey(name.ToUpper()) Then
                         Press(mods, "key " & KeyNames(name.ToUpper()))
                     Else
@@ -47,7 +47,7 @@ Namespace My
                     End If
                     i = close
                 Else
-                    Press(mods, "type -- " & Quote(c))
+                    TypeChar(target, mods, c)
                 End If
                 i += 1
             End While
@@ -74,6 +74,23 @@ Namespace My
                 Return c IsNot Nothing AndAlso c.PreProcessControlMessage(m) = PreProcessControlState.MessageProcessed
             End Function
         End Class
+
+        ' A character outside ASCII ("£") is not in the X keymap: xdotool would map a spare keycode
+        ' for it, which Mono's X11 keyboard cannot take. It goes into the focused text box as typed.
+        Private Shared Sub TypeChar(target As Form, mods As List(Of String), text As String)
+            If AscW(text) <= 126 Then
+                Press(mods, "type -- " & Quote(text))
+                Return
+            End If
+            Dim focused As Control = target
+            While TypeOf focused Is ContainerControl AndAlso CType(focused, ContainerControl).ActiveControl IsNot Nothing
+                focused = CType(focused, ContainerControl).ActiveControl
+            End While
+            If TypeOf focused Is TextBoxBase AndAlso Not mods.Contains("ctrl") AndAlso Not mods.Contains("alt") Then
+                CType(focused, TextBoxBase).SelectedText = text
+            End If
+            mods.Clear()
+        End Sub
 
         Private Shared Sub Press(mods As List(Of String), command As String)
             If mods.Count > 0 Then Xdo("keydown " & String.Join(" ", mods))

@@ -221,7 +221,7 @@ Public Class BwSetupForm
             ' The empty BIZZWIZZ.DAT marks the company folder, so Browse, which filters on .dat
             ' files, can locate it and keep that file's folder.
             Dim f = New IO.FileInfo(Tofolder & "BIZZWIZZ.DAT")
-            f.Create()
+            f.Create().Close()
 
             FileList.Pattern = "*.fil;demo*.*;*.bmp;*.jpg;*.ico;*.gif;*.jif;*.jpeg;netset.exe"
             FileList.Refresh()

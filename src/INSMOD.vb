@@ -146,6 +146,7 @@ record_lock_trapend:
             h = h + 1
             If h = 6 Then
                 If MsgBox(openname & " is " & Err.Description & " - " & Str(Err.Number), MsgBoxStyle.OkCancel + MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo, "File Locked") = vbRetry Then
+                    h = 0
                     Resume
                 End If
             Else
@@ -192,7 +193,7 @@ record_repeatend:
         MsgBox(openname & " Record could not be saved " & Str(Err.Number) & " - " & Err.Description)
     End Sub
     Public Sub loadNoPath(ByVal openname As String, ByRef endi As Integer, ByRef rcnum As Integer, ByVal typ As Integer, ByVal ln As Integer)
-        Dim a As Integer
+        Dim a, h As Integer
         On Error GoTo record_lock_trapend
         FileOpen(1, openname, OpenMode.Random, , OpenShare.LockReadWrite, ln)
         endi = Val(Format(LOF(1) / ln, "0"))
@@ -205,7 +206,10 @@ record_lock_trapend:
             For a = 1 To 1000000
             Next a
             Beep()
-            Resume
+            h = h + 1
+            If h < 5 Then
+                Resume
+            End If
         End If
         FileClose(1)
         endi = 0

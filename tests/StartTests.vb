@@ -26,5 +26,13 @@ Public Class StartTests
         Assert.Equal(31, DaysLeft())
         ' A second start reads the same files back.
         Run(Sub(form) Assert.Equal("Default Company", form.companyNameBox.Text))
+        ' A Util.fil that stays locked is reported, not waited on for good.
+        Run(Sub(form)
+                Using lock As New FileStream("Util.fil", FileMode.Open, FileAccess.Read, FileShare.None)
+                    Answer("OK")
+                    ReadUtil()
+                End Using
+            End Sub)
+        Assert.StartsWith("loadfiles: Util.fil Record could not be loaded  75", Seen(0))
     End Sub
 End Class

@@ -1,12 +1,6 @@
 Imports Microsoft.VisualBasic
-Imports Microsoft.VisualBasic.Compatibility.VB6
 Imports System
-Imports System.IO.Ports
-Imports System.Math
-Imports Microsoft.Win32
 Imports System.IO
-Imports System.Data
-Imports System.Data.OleDb
 Imports System.Media
 
 Public Class BwSetupForm

@@ -75,8 +75,8 @@ Public Class BwSetupForm
             PathLabel.Text = Trim(Utilfile0.Bpath50)
         End If
         ' The button is designed 90 wide, and font scaling widens it past 100 at larger DPI, e.g.
-        ' about 112 at 120 DPI. Style 16+4096 is a critical, system-modal message.
-        If installBut.Width > 100 Then MsgBox("THE WINDOWS FONT (DPI)  IS TO LARGE PLEASE RESET WINDOW SCREEN FONTS TO (96 DPI ) AS VELRAVAN CYNEFEN WILL ONLY WORK AT 96DPI", 16 + 4096 + 0, Nothing)
+        ' about 112 at 120 DPI.
+        If installBut.Width > 100 Then MsgBox("THE WINDOWS FONT (DPI)  IS TO LARGE PLEASE RESET WINDOW SCREEN FONTS TO (96 DPI ) AS VELRAVAN CYNEFEN WILL ONLY WORK AT 96DPI", vbCritical + vbSystemModal, Nothing)
         d = "0"
         PUP(Mid(Utilfile0.serialNum0, 1, 3), d, 5)
         ' Below 1 enables Emergency and below 61 enables Unlock, so both are enabled when d is 0.
@@ -184,9 +184,9 @@ Public Class BwSetupForm
             ' Old data is offered when the folder does not exist yet or the box is ticked.
             ' DirectoryCopy overwrites matching files and copies subfolders.
             If Not oldver.Exists Or loadoldCk.Checked Then
-                If MsgBox("Do you have an older version of mobile Invoicing" & Chr(13) & "If you Do Press YES to copy old version Data", 32 + 4, "Copy old version data to new version") = 6 Then
+                If MsgBox("Do you have an older version of mobile Invoicing" & vbCr & "If you Do Press YES to copy old version Data", vbQuestion + vbYesNo, "Copy old version data to new version") = vbYes Then
                     fromfolder = "C:\QualeNia18\company" & countIt.ToString
-                    fromfolder = Trim(InputBox("Please change OLD Data Folder name if not correct. * For COMPANY " & countIt.ToString & " *" & Chr(13) & Chr(13) & "Note: Press Cancel to Abort and Redo! ", "OLD DATA FOLDER FOR COMPANY " & countIt.ToString, fromfolder))
+                    fromfolder = Trim(InputBox("Please change OLD Data Folder name if not correct. * For COMPANY " & countIt.ToString & " *" & vbCr & vbCr & "Note: Press Cancel to Abort and Redo! ", "OLD DATA FOLDER FOR COMPANY " & countIt.ToString, fromfolder))
                     ' Cancel in InputBox returns an empty string. Leaving here skips the remaining
                     ' companies and the program launch, though Util.fil was already saved above.
                     If fromfolder = "" Then Exit Sub
@@ -245,12 +245,12 @@ skip:
         Exit Sub
 
 ErrorInstall:
-        MsgBox("Directory Path not valid re-Select path for Directory" & Chr(13) & Str(Err.Number) & " - " & Err.Description & Chr(13) & Tofolder, vbCritical, "Install Error")
+        MsgBox("Directory Path not valid re-Select path for Directory" & vbCr & Str(Err.Number) & " - " & Err.Description & vbCr & Tofolder, vbCritical, "Install Error")
         ' Reset closes files opened with FileOpen before leaving.
         Reset()
         Exit Sub
 ErrorCopy:
-        MsgBox(" Error in copy File " & Chr(13) & Trim(FileList.Text) & "  to  " & k & Chr(13) & Err.Description, vbExclamation)
+        MsgBox(" Error in copy File " & vbCr & Trim(FileList.Text) & "  to  " & k & vbCr & Err.Description, vbExclamation)
         Reset()
         ' Resume Next continues at the statement after the failed one.
         Resume Next
@@ -411,9 +411,8 @@ ErrorCopy:
             If Val(CompanyNoBox.Text) = 5 Then Utilfile0.Bpath50 = Trim(tempName)
         Else
             ChDir(iniDir)
-            ' 256+32+4 is Yes/No with a question icon and No as default. Yes resets to the default
-            ' path for the selected company.
-            If MsgBox("Path change was canceled do you wish to change to the Default Path" & Chr(13) & Chr(13) & "Press YES for the Default Path" & Chr(13) & "Press NO for no change to the Currently saved path.", 256 + 32 + 4, "Which Path") = 6 Then
+            ' No is the default. Yes resets to the default path for the selected company.
+            If MsgBox("Path change was canceled do you wish to change to the Default Path" & vbCr & vbCr & "Press YES for the Default Path" & vbCr & "Press NO for no change to the Currently saved path.", vbDefaultButton2 + vbQuestion + vbYesNo, "Which Path") = vbYes Then
                 tempName = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
                 If Val(CompanyNoBox.Text) = 1 Then Utilfile0.Bpath10 = tempName & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
                 If Val(CompanyNoBox.Text) = 2 Then Utilfile0.Bpath20 = tempName & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar : PathLabel.Text = tempName & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
@@ -512,7 +511,7 @@ ErrorCopy:
 
     Private Sub texitbut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles texitbut.Click
         ' Settings saved earlier by Load or Browse remain in Util.fil.
-        If MsgBox("WIZARD WILL END WITHOUT SAVING SETUPS", 1 + 16 + 0, "End Wizard") = vbOK Then
+        If MsgBox("WIZARD WILL END WITHOUT SAVING SETUPS", vbOKCancel + vbCritical, "End Wizard") = vbOK Then
             Application.Exit()
             End
         End If

@@ -145,7 +145,7 @@ record_lock_trapend:
             Threading.Thread.Sleep(1000)
             h = h + 1
             If h = 6 Then
-                If MsgBox(openname & " is " & Err.Description & " - " & Str(Err.Number), MsgBoxStyle.OkCancel + MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo, "File Locked") = vbRetry Then
+                If MsgBox(openname & " is " & Err.Description & " - " & Str(Err.Number), MsgBoxStyle.RetryCancel + MsgBoxStyle.SystemModal, "File Locked") = vbRetry Then
                     h = 0
                     Resume
                 End If

@@ -12,7 +12,7 @@ Public Class BwSetupForm
 
         Dim i As Integer
         Dim utiltest = New IO.FileInfo("Util.fil")
-        Dim sDrive As String
+        Dim parentFolder As String
         If Not utiltest.Exists Then
             setupUtilFile()
         End If
@@ -38,12 +38,12 @@ Public Class BwSetupForm
             ' Parent of the current folder, e.g. CurDir "C:\Apps\Mobinv" gives "C:\Apps" and
             ' company 1 at "C:\Apps\Company1\". LastIndexOf is zero-based, so Mid takes exactly
             ' the characters before the last backslash.
-            sDrive = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
-            Utilfile0.Bpath10 = sDrive & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
-            Utilfile0.Bpath20 = sDrive & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
-            Utilfile0.Bpath30 = sDrive & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
-            Utilfile0.Bpath40 = sDrive & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
-            Utilfile0.Bpath50 = sDrive & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
+            parentFolder = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
+            Utilfile0.Bpath10 = parentFolder & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath20 = parentFolder & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath30 = parentFolder & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath40 = parentFolder & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
+            Utilfile0.Bpath50 = parentFolder & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
             SaveNoPath("Util.fil", 0, 1, 2, utln)
         End If
         If Utilfile0.windowsXP0 = "1" Then
@@ -101,13 +101,13 @@ Public Class BwSetupForm
         Utilfile0.Bname30 = Space(25)
         Utilfile0.Bname40 = Space(25)
         Utilfile0.Bname50 = Space(25)
-        Dim sDrive As String
-        sDrive = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
-        Utilfile0.Bpath10 = sDrive & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
-        Utilfile0.Bpath20 = sDrive & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
-        Utilfile0.Bpath30 = sDrive & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
-        Utilfile0.Bpath40 = sDrive & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
-        Utilfile0.Bpath50 = sDrive & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
+        Dim parentFolder As String
+        parentFolder = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
+        Utilfile0.Bpath10 = parentFolder & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath20 = parentFolder & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath30 = parentFolder & Path.DirectorySeparatorChar & "Company3" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath40 = parentFolder & Path.DirectorySeparatorChar & "Company4" & Path.DirectorySeparatorChar
+        Utilfile0.Bpath50 = parentFolder & Path.DirectorySeparatorChar & "Company5" & Path.DirectorySeparatorChar
 
         SaveNoPath("Util.fil", 0, 1, 2, utln)
         Dim T = New IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3) & "sysm9.dll"))
@@ -116,7 +116,7 @@ Public Class BwSetupForm
     Private Sub installBut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles installBut.Click
         Dim i, j, countIt As Integer
         On Error Resume Next
-        Dim fromfolder, k As String
+        Dim fromfolder, tofile As String
         Dim T = New IO.FileInfo(LCase(Mid(Utilfile0.serialNum0, 1, 3)) & "sysm9.dll")
         If Not T.Exists Then PUP(Mid(Utilfile0.serialNum0, 1, 3), "31", 1)
         ' This is a string comparison, so any value from "2" upward caps a trial copy at one
@@ -221,11 +221,11 @@ Public Class BwSetupForm
             FileList.Refresh()
             For i = 0 To FileList.Items.Count - 1
                 FileList.SetSelected(i, True)
-                k = Tofolder & Trim(FileList.Text)
+                tofile = Tofolder & Trim(FileList.Text)
                 ' The copy does not overwrite, so a file already in the folder raises an error
                 ' that ErrorCopy reports before the loop goes on.
-                My.Computer.FileSystem.CopyFile(Trim(FileList.Text), k, False)
-                System.IO.File.SetAttributes(k, IO.FileAttributes.Normal)
+                My.Computer.FileSystem.CopyFile(Trim(FileList.Text), tofile, False)
+                System.IO.File.SetAttributes(tofile, IO.FileAttributes.Normal)
                 ' Each company gets a band of 20 on the bar; company 2, file 15 gives 35. The cap
                 ' keeps the value within the bar's default maximum of 100.
                 j = (countIt - 1) * 20 + i
@@ -250,7 +250,7 @@ ErrorInstall:
         Reset()
         Exit Sub
 ErrorCopy:
-        MsgBox(" Error in copy File " & vbCr & Trim(FileList.Text) & "  to  " & k & vbCr & Err.Description, vbExclamation)
+        MsgBox(" Error in copy File " & vbCr & Trim(FileList.Text) & "  to  " & tofile & vbCr & Err.Description, vbExclamation)
         Reset()
         ' Resume Next continues at the statement after the failed one.
         Resume Next
@@ -304,7 +304,7 @@ ErrorCopy:
     ''' Clicking either box always leaves it ticked and the other cleared. windowsXP0 is "1" for XP
     ''' and "0" otherwise.
     ''' </summary>
-    Private Sub VisaCk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VistaCk.Click
+    Private Sub VistaCk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VistaCk.Click
         VistaCk.Checked = True
         xpCk.Checked = False
         Utilfile0.windowsXP0 = "0"

@@ -87,7 +87,7 @@ Partial Class keypad
         Me.Label56 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.updnscrbut = New System.Windows.Forms.Button()
-        Me.FindExitBut = New System.Windows.Forms.Button()
+        Me.ExitBut = New System.Windows.Forms.Button()
         Me.homeKey = New System.Windows.Forms.Label()
         Me.EndKey = New System.Windows.Forms.Label()
         Me.LabelUp = New System.Windows.Forms.Label()
@@ -1049,15 +1049,15 @@ Partial Class keypad
         Me.updnscrbut.Text = "Up / Down"
         Me.updnscrbut.UseVisualStyleBackColor = True
         '
-        'FindExitBut
+        'ExitBut
         '
-        Me.FindExitBut.Location = New System.Drawing.Point(920, 2)
-        Me.FindExitBut.Name = "FindExitBut"
-        Me.FindExitBut.Size = New System.Drawing.Size(100, 28)
-        Me.FindExitBut.TabIndex = 81
-        Me.FindExitBut.TabStop = False
-        Me.FindExitBut.Text = "Hide"
-        Me.FindExitBut.UseVisualStyleBackColor = True
+        Me.ExitBut.Location = New System.Drawing.Point(920, 2)
+        Me.ExitBut.Name = "ExitBut"
+        Me.ExitBut.Size = New System.Drawing.Size(100, 28)
+        Me.ExitBut.TabIndex = 81
+        Me.ExitBut.TabStop = False
+        Me.ExitBut.Text = "Hide"
+        Me.ExitBut.UseVisualStyleBackColor = True
         '
         'homeKey
         '
@@ -1281,7 +1281,7 @@ Partial Class keypad
         Me.Controls.Add(Me.Label56)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.updnscrbut)
-        Me.Controls.Add(Me.FindExitBut)
+        Me.Controls.Add(Me.ExitBut)
         Me.Controls.Add(Me.homeKey)
         Me.Controls.Add(Me.EndKey)
         Me.Controls.Add(Me.LabelUp)

@@ -16,7 +16,7 @@ Partial Class keypad
     Friend WithEvents key17 As System.Windows.Forms.Label
     Friend WithEvents key23 As System.Windows.Forms.Label
     Friend WithEvents capskey As System.Windows.Forms.Label
-    Friend WithEvents FindExitBut As System.Windows.Forms.Button
+    Friend WithEvents ExitBut As System.Windows.Forms.Button
 
     Friend WithEvents Label1 As System.Windows.Forms.Label
 

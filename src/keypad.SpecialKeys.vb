@@ -199,7 +199,7 @@ Partial Class keypad
         My.Computer.Keyboard.SendKeys("~", True)
     End Sub
 
-    Private Sub FindExitBut_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FindExitBut.MouseUp
+    Private Sub ExitBut_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ExitBut.MouseUp
         ' Centres the entry form vertically before the keypad hides, for example ScrH 768 and
         ' height 400 give Top 184.
         formname.Top = (ScrH - formname.Height) / 2

@@ -91,7 +91,7 @@ Public Class KeypadTests
                 Pad.updnscrbut.PerformClick()
                 Assert.Equal(2, form.Top)
                 form.Height = designed
-                Keys("FindExitBut")
+                Keys("ExitBut")
                 Assert.False(Pad.Visible)
                 Assert.Equal(CInt((scrH - form.Height) / 2), form.Top)
             End Sub)

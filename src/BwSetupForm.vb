@@ -11,9 +11,8 @@ Public Class BwSetupForm
         Me.Text = "Company Wizard"
 
         Dim i As Integer
-        Dim utiltest = New IO.FileInfo("Util.fil")
         Dim parentFolder As String
-        If Not utiltest.Exists Then
+        If Not File.Exists("Util.fil") Then
             setupUtilFile()
         End If
         loadNoPath("Util.fil", 0, 1, 2, utln)
@@ -180,10 +179,10 @@ Public Class BwSetupForm
             End If
 
 
-            Dim oldver = New IO.DirectoryInfo(Tofolder)
+            Dim companyDir = New IO.DirectoryInfo(Tofolder)
             ' Old data is offered when the folder does not exist yet or the box is ticked.
             ' DirectoryCopy overwrites matching files and copies subfolders.
-            If Not oldver.Exists Or loadoldCk.Checked Then
+            If Not companyDir.Exists Or loadoldCk.Checked Then
                 If MsgBox("Do you have an older version of mobile Invoicing" & vbCr & "If you Do Press YES to copy old version Data", vbQuestion + vbYesNo, "Copy old version data to new version") = vbYes Then
                     fromfolder = "C:\QualeNia18\company" & countIt.ToString
                     fromfolder = Trim(InputBox("Please change OLD Data Folder name if not correct. * For COMPANY " & countIt.ToString & " *" & vbCr & vbCr & "Note: Press Cancel to Abort and Redo! ", "OLD DATA FOLDER FOR COMPANY " & countIt.ToString, fromfolder))
@@ -201,8 +200,7 @@ Public Class BwSetupForm
             On Error GoTo ErrorCopy
             ' A folder that already holds catnames.fil counts as set up. Only netset.exe is
             ' refreshed, with overwrite, and no starter files are copied over existing data.
-            Dim catf = New IO.FileInfo(Tofolder & "catnames.fil")
-            If catf.Exists Then
+            If File.Exists(Tofolder & "catnames.fil") Then
                 ProgressBar1.Visible = True
                 ProgressBar1.Value = countIt * 20
                 My.Computer.FileSystem.CopyFile("netset.exe", Tofolder & "netset.exe", True)
@@ -214,8 +212,7 @@ Public Class BwSetupForm
             Application.DoEvents()
             ' The empty BIZZWIZZ.DAT marks the company folder, so Browse, which filters on .dat
             ' files, can locate it and keep that file's folder.
-            Dim f = New IO.FileInfo(Tofolder & "BIZZWIZZ.DAT")
-            f.Create().Close()
+            File.Create(Tofolder & "BIZZWIZZ.DAT").Close()
 
             FileList.Pattern = "*.fil;demo*.*;*.bmp;*.jpg;*.ico;*.gif;*.jif;*.jpeg;netset.exe"
             FileList.Refresh()
@@ -229,7 +226,7 @@ Public Class BwSetupForm
                 ' Each company gets a band of 20 on the bar; company 2, file 15 gives 35. The cap
                 ' keeps the value within the bar's default maximum of 100.
                 j = (countIt - 1) * 20 + i
-                If j < 101 Then ProgressBar1.Value = (countIt - 1) * 20 + i
+                If j < 101 Then ProgressBar1.Value = j
                 ProgressBar1.Refresh()
                 Application.DoEvents()
             Next

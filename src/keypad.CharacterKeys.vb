@@ -70,7 +70,7 @@ Partial Public Class keypad
             ' With Shift latched, the label text is sent unbraced, so SendKeys parses it with its
             ' own syntax rather than as a literal character. Waiting (True) lets the key be
             ' processed before Shift is released on the next line.
-            My.Computer.Keyboard.SendKeys(sender.text.ToString, True)
+            My.Computer.Keyboard.SendKeys(sender.Text, True)
             capskey_Mouseup(shiftKey, Nothing)
             Exit Sub
         End If
@@ -81,17 +81,17 @@ Partial Public Class keypad
             LabelAlt.BackColor = Color.Gainsboro
             sender.BackColor = SystemColors.Control
             INSMOD.formname.Focus()
-            My.Computer.Keyboard.SendKeys("%" + sender.text.ToString, True)
+            My.Computer.Keyboard.SendKeys("%" + sender.Text, True)
         ElseIf LabelCtrl.BackColor <> Color.Gainsboro Then
             LabelCtrl.BackColor = Color.Gainsboro
             sender.BackColor = SystemColors.Control
             INSMOD.formname.Focus()
-            My.Computer.Keyboard.SendKeys("^" + sender.text.ToString, True)
+            My.Computer.Keyboard.SendKeys("^" + sender.Text, True)
         Else
             sender.BackColor = SystemColors.Control
             INSMOD.formname.Focus()
             ' Braces make SendKeys treat characters such as +, ^, % and ~ as literal keys.
-            My.Computer.Keyboard.SendKeys("{" + sender.text.ToString + "}", True)
+            My.Computer.Keyboard.SendKeys("{" + sender.Text + "}", True)
         End If
     End Sub
 

@@ -287,22 +287,22 @@ Partial Class keypad
             formname.Focus()
             ' The label's caption is used as the SendKeys key name inside braces, so each caption
             ' must be a valid name, for example "F5" becomes "+{F5}".
-            My.Computer.Keyboard.SendKeys("+{" & sender.text.ToString & "}", True)
+            My.Computer.Keyboard.SendKeys("+{" & sender.Text & "}", True)
             capskey_Mouseup(shiftKey, Nothing)
         ElseIf LabelAlt.BackColor <> Color.Gainsboro Then
             LabelAlt.BackColor = Color.Gainsboro
             sender.BackColor = Color.Gainsboro
             formname.Focus()
-            My.Computer.Keyboard.SendKeys("%{" & sender.text.ToString & "}", True)
+            My.Computer.Keyboard.SendKeys("%{" & sender.Text & "}", True)
         ElseIf LabelCtrl.BackColor <> Color.Gainsboro Then
             LabelCtrl.BackColor = Color.Gainsboro
             sender.BackColor = Color.Gainsboro
             formname.Focus()
-            My.Computer.Keyboard.SendKeys("^{" & sender.text.ToString & "}", True)
+            My.Computer.Keyboard.SendKeys("^{" & sender.Text & "}", True)
         Else
             sender.BackColor = Color.Gainsboro
             formname.Focus()
-            My.Computer.Keyboard.SendKeys("{" & sender.text.ToString & "}", True)
+            My.Computer.Keyboard.SendKeys("{" & sender.Text & "}", True)
         End If
     End Sub
 

@@ -36,7 +36,7 @@ Public Class BwSetupForm
         If Mid(UCase(Trim(SNBox.Text)), 5, 1) <> "X" Then 'not network installation
             ' Parent of the current folder, e.g. CurDir "C:\Apps\Mobinv" gives "C:\Apps" and
             ' company 1 at "C:\Apps\Company1\". LastIndexOf is zero-based, so Mid takes exactly
-            ' the characters before the last backslash.
+            ' the characters before the last path separator.
             parentFolder = Mid(CurDir, 1, CurDir.LastIndexOf(Path.DirectorySeparatorChar))
             Utilfile0.Bpath10 = parentFolder & Path.DirectorySeparatorChar & "Company1" & Path.DirectorySeparatorChar
             Utilfile0.Bpath20 = parentFolder & Path.DirectorySeparatorChar & "Company2" & Path.DirectorySeparatorChar
@@ -392,7 +392,7 @@ ErrorCopy:
         Dim tempName As String = OpenFileDialog1.FileName
         If Trim(tempName) <> "" Then
 
-            ' Keeps the chosen file's folder with its trailing backslash, e.g.
+            ' Keeps the chosen file's folder with its trailing path separator, e.g.
             ' "D:\Share\Co2\BIZZWIZZ.DAT" gives "D:\Share\Co2\".
             tempName = tempName.Substring(0, tempName.LastIndexOf(Path.DirectorySeparatorChar) + 1)
             PathLabel.Text = Trim(tempName)
